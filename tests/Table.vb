@@ -25,9 +25,10 @@ Friend Module Table
     ''' <summary>
     ''' Draws the first cards off the unshuffled deck, deals to the players and places every bet.
     ''' The deck runs Ace to King of Hearts, then Diamonds, Clubs and Spades; each player gets one
-    ''' card in turn, then the dealer, then each player again and the dealer.
+    ''' card in turn, then the dealer, then each player again and the dealer. Returns the dealer's
+    ''' score when the deal itself ends the hand, as a dealer's blackjack does.
     ''' </summary>
-    Friend Sub Deal(dealer As CardTestForm, players As Integer, Optional drawn As Integer = 0)
+    Friend Function Deal(dealer As CardTestForm, players As Integer, Optional drawn As Integer = 0) As String
         For card = 1 To drawn
             dealer.Deck.DealCard()
         Next
@@ -35,10 +36,11 @@ Friend Module Table
                        dealer.ThreePlayersRadioButton, dealer.FourPlayersRadioButton}
         choices(players - 1).Checked = True
         dealer.DealButton.PerformClick()
-        For seat = 1 To players
-            Click(dealer.PlayersForm(seat).PlaceBetButton)
+        For seat = 1 To players - 1
+            dealer.PlayersForm(seat).PlaceBetButton.PerformClick()
         Next
-    End Sub
+        Return Click(dealer.PlayersForm(players).PlaceBetButton)
+    End Function
 
     ''' <summary>
     ''' Clicks a button. When the click ends the hand, closes the modal "Hand Complete" box and
