@@ -67,8 +67,10 @@ Public Class Form2
         If HitNumberInteger = 6 And HandTotal1Integer < 22 Then
             ' The value 6 means five cards have been dealt without passing 21.
             ScoreLabel.Text = "Charlie"
+            HitButton.Enabled = False
+            StandButton.Enabled = False
             CardTestForm.Enable()
-
+            Exit Sub
         End If
 
         ' If Total = 21 then force a stand

@@ -80,6 +80,7 @@ Public Class TableTests
         second.HitButton.PerformClick()
         second.HitButton.PerformClick() ' Two, then Three: five cards, 13.
         Assert.Equal("Charlie", second.ScoreLabel.Text)
+        Assert.False(second.HitButton.Enabled Or second.StandButton.Enabled)
         Assert.True(dealer.DealerHitButton.Enabled)
 
         dealer = NewTable()
