@@ -227,7 +227,7 @@ Public Class CardTestForm
 
                     Credits(i) = PlayersForm(i).TotalCreditsLabel.Text
 
-                Else
+                ElseIf Int32.Parse(ScoreLabel.Text.Substring(5)) < Int32.Parse(PlayersForm(i).ScoreLabel.Text.Substring(5)) Then
                     PlayersForm(i).TotalCreditsLabel.Text = (Int32.Parse(PlayersForm(i).TotalCreditsLabel.Text) + Int32.Parse(PlayersForm(i).BetTextBox.Text)).ToString
 
                     Credits(i) = PlayersForm(i).TotalCreditsLabel.Text

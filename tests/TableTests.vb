@@ -126,16 +126,16 @@ Public Class TableTests
         dealer = NewTable()
         Deal(dealer, 2, drawn:=7) ' Eight and Jack, Nine and Queen; the dealer has Ten and King.
         dealer.PlayersForm(1).StandButton.PerformClick()
-        dealer.PlayersForm(2).HitButton.PerformClick() ' Ace of Diamonds: 20 ties the dealer.
+        dealer.PlayersForm(2).HitButton.PerformClick() ' Ace of Diamonds: 20 ties the dealer, a push.
         dealer.PlayersForm(2).StandButton.PerformClick()
         Assert.Equal("Hard 20", Click(dealer.DealerStandButton))
-        Assert.Equal({"90", "110"}, {Credits(1), Credits(2)})
+        Assert.Equal({"90", "100"}, {Credits(1), Credits(2)})
         Assert.False(dealer.PlayersForm(1).Visible Or dealer.PlayersForm(2).Visible)
         Assert.True(dealer.DealButton.Enabled And dealer.ShuffleButton.Enabled)
 
         dealer.DealButton.PerformClick()
         Assert.Equal("90", dealer.PlayersForm(1).TotalCreditsLabel.Text)
-        Assert.Equal("110", dealer.PlayersForm(2).TotalCreditsLabel.Text)
+        Assert.Equal("100", dealer.PlayersForm(2).TotalCreditsLabel.Text)
     End Sub
 
     <Fact>
