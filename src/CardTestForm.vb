@@ -273,8 +273,8 @@ Public Class CardTestForm
 
         For i = 1 To NumberOfPlayersInteger
             With PlayersForm(i)
-                ' The forms are hidden, and new ones are created on the next deal.
-                .Visible = False
+                ' The forms are closed, and new ones are created on the next deal.
+                .Close()
                 .HandTotal1Integer = 0
                 .HitNumberInteger = 1
                 .AceCounterInteger = 0
