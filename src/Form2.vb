@@ -195,7 +195,8 @@ Public Class Form2
             ' reset counter for play start loop
             CardTestForm.frm = 0
 
-            CardTestForm.Enable()
+            ' A dealer blackjack has already scored the hand and turned Deal back on.
+            If CardTestForm.DealButton.Enabled = False Then CardTestForm.Enable()
 
         Else
             CardTestForm.Enable()

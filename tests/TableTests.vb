@@ -157,5 +157,6 @@ Public Class TableTests
         dealer.Deck = New DeckOfCards
         Assert.Equal("Blackjack", Deal(dealer, 1, drawn:=11))
         Assert.Equal("100", Credits(1))
+        Assert.False(dealer.DealerHitButton.Enabled Or dealer.DealerStandButton.Enabled)
     End Sub
 End Class
