@@ -127,6 +127,8 @@ Public Class CardTestForm
     Public Sub DealerHitButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DealerHitButton.Click
 
         crd = Deck.DealCard()
+        ' When the deck has run out, it is shuffled again and the hand goes on.
+        If crd Is Nothing Then Deck.Shuffle() : crd = Deck.DealCard()
         CardImage((HitNumberInteger)).Image = GetCardImage(crd) ' present  card in pict box
         HitNumberInteger = (HitNumberInteger + 1)
 

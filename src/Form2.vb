@@ -19,6 +19,8 @@ Public Class Form2
 
         ' deal a card from the shared deck on the main form
         crd = CardTestForm.Deck.DealCard()
+        ' When the deck has run out, it is shuffled again and the hand goes on.
+        If crd Is Nothing Then CardTestForm.Deck.Shuffle() : crd = CardTestForm.Deck.DealCard()
 
         ' get and display image of card
         HandImages(HitNumberInteger).Image = CardTestForm.GetCardImage(crd)

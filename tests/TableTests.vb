@@ -29,6 +29,14 @@ Public Class TableTests
         Assert.Equal(fourDecks.OrderBy(Function(card) card), shuffled.OrderBy(Function(card) card))
         Assert.NotEqual(fourDecks, shuffled)
         Assert.Null(dealer.Deck.DealCard())
+
+        ' The last four cards, Ten to King of Spades, give the player and the dealer 20 each. A
+        ' hit on the empty deck shuffles it again and always ends the hand at 21 or over.
+        dealer = NewTable()
+        Deal(dealer, 1, drawn:=48)
+        dealer.PlayersForm(1).HitButton.PerformClick()
+        Assert.False(dealer.PlayersForm(1).HitButton.Enabled)
+        Assert.NotNull(Click(dealer.DealerHitButton))
     End Sub
 
     <Fact>
