@@ -240,9 +240,9 @@ Public Class CardTestForm
                 If PlayersForm(i).ScoreLabel.Text = "Blackjack" Then
                     If ScoreLabel.Text <> "Blackjack" Then
                         ' A player blackjack against any other dealer hand pays 1.5 times the bet,
-                        ' so a bet of 10 adds 15. When both hands are blackjack, credits are left
-                        ' unchanged.
-                        PlayersForm(i).TotalCreditsLabel.Text = (Int32.Parse(PlayersForm(i).TotalCreditsLabel.Text) + (1.5 * Int32.Parse(PlayersForm(i).BetTextBox.Text))).ToString
+                        ' so a bet of 10 adds 15; a half credit is dropped, so 15 adds 22. When both
+                        ' hands are blackjack, credits are left unchanged.
+                        PlayersForm(i).TotalCreditsLabel.Text = (Int32.Parse(PlayersForm(i).TotalCreditsLabel.Text) + Int(1.5 * Int32.Parse(PlayersForm(i).BetTextBox.Text))).ToString
                         Credits(i) = PlayersForm(i).TotalCreditsLabel.Text
                     End If
                 Else

@@ -28,7 +28,8 @@ Friend Module Table
     ''' card in turn, then the dealer, then each player again and the dealer. Returns the dealer's
     ''' score when the deal itself ends the hand, as a dealer's blackjack does.
     ''' </summary>
-    Friend Function Deal(dealer As CardTestForm, players As Integer, Optional drawn As Integer = 0) As String
+    Friend Function Deal(dealer As CardTestForm, players As Integer, Optional drawn As Integer = 0,
+                         Optional bet As String = "10") As String
         For card = 1 To drawn
             dealer.Deck.DealCard()
         Next
@@ -36,6 +37,9 @@ Friend Module Table
                        dealer.ThreePlayersRadioButton, dealer.FourPlayersRadioButton}
         choices(players - 1).Checked = True
         dealer.DealButton.PerformClick()
+        For seat = 1 To players
+            dealer.PlayersForm(seat).BetTextBox.Text = bet
+        Next
         For seat = 1 To players - 1
             dealer.PlayersForm(seat).PlaceBetButton.PerformClick()
         Next

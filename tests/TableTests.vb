@@ -154,9 +154,10 @@ Public Class TableTests
         Assert.Equal({"90", "90"}, {Credits(1), Credits(2)})
 
         dealer = NewTable()
-        Deal(dealer, 1, drawn:=11) ' Queen of Hearts and Ace of Diamonds; the dealer has King and Two.
+        ' Queen of Hearts and Ace of Diamonds; the dealer has King and Two. A bet of 15 pays 22.
+        Deal(dealer, 1, drawn:=11, bet:="15")
         Click(dealer.DealerStandButton)
-        Assert.Equal("115", Credits(1))
+        Assert.Equal("122", Credits(1))
 
         ' A deck of two runs, Ace to King then Ace, puts a second ace two cards after Queen and King.
         dealer = NewTable()
