@@ -158,6 +158,8 @@ Public Class Form2
 
     Private Sub PlaceBetButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PlaceBetButton.Click
         ' place bet
+        ' Scoring adds or takes the bet as a whole number, so any other bet is not taken.
+        If Not Integer.TryParse(BetTextBox.Text, Nothing) Then Exit Sub
         PlaceBetButton.Enabled = False
         BetTextBox.Enabled = False
         ' After bet is placed run through players playing their hands

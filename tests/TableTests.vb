@@ -52,6 +52,10 @@ Public Class TableTests
         Assert.Equal("150", second.TotalCreditsLabel.Text)
 
         Assert.False(second.Enabled)
+        first.BetTextBox.Text = "ten"
+        first.PlaceBetButton.PerformClick()
+        Assert.True(first.PlaceBetButton.Enabled)
+        first.BetTextBox.Text = "10"
         first.PlaceBetButton.PerformClick()
         Assert.True(second.Enabled)
         Assert.Equal("", first.ScoreLabel.Text)
