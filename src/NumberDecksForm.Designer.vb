@@ -24,7 +24,7 @@ Partial Class NumberDecksForm
     Private Sub InitializeComponent()
         Me.OneDeckRadioButton = New System.Windows.Forms.RadioButton()
         Me.GroupBox1 = New System.Windows.Forms.GroupBox()
-        Me.TwoDecksRadioButton = New System.Windows.Forms.RadioButton()
+        Me.FourDecksRadioButton = New System.Windows.Forms.RadioButton()
         Me.ContinueButton = New System.Windows.Forms.Button()
         Me.EndGameButton = New System.Windows.Forms.Button()
         Me.GroupBox2 = New System.Windows.Forms.GroupBox()
@@ -49,7 +49,7 @@ Partial Class NumberDecksForm
         '
         'GroupBox1
         '
-        Me.GroupBox1.Controls.Add(Me.TwoDecksRadioButton)
+        Me.GroupBox1.Controls.Add(Me.FourDecksRadioButton)
         Me.GroupBox1.Controls.Add(Me.OneDeckRadioButton)
         Me.GroupBox1.Location = New System.Drawing.Point(12, 12)
         Me.GroupBox1.Name = "GroupBox1"
@@ -58,15 +58,15 @@ Partial Class NumberDecksForm
         Me.GroupBox1.TabStop = False
         Me.GroupBox1.Text = "Number of Decks: "
         '
-        'TwoDecksRadioButton
+        'FourDecksRadioButton
         '
-        Me.TwoDecksRadioButton.AutoSize = True
-        Me.TwoDecksRadioButton.Location = New System.Drawing.Point(17, 42)
-        Me.TwoDecksRadioButton.Name = "TwoDecksRadioButton"
-        Me.TwoDecksRadioButton.Size = New System.Drawing.Size(80, 17)
-        Me.TwoDecksRadioButton.TabIndex = 1
-        Me.TwoDecksRadioButton.Text = "Four Decks"
-        Me.TwoDecksRadioButton.UseVisualStyleBackColor = True
+        Me.FourDecksRadioButton.AutoSize = True
+        Me.FourDecksRadioButton.Location = New System.Drawing.Point(17, 42)
+        Me.FourDecksRadioButton.Name = "FourDecksRadioButton"
+        Me.FourDecksRadioButton.Size = New System.Drawing.Size(80, 17)
+        Me.FourDecksRadioButton.TabIndex = 1
+        Me.FourDecksRadioButton.Text = "Four Decks"
+        Me.FourDecksRadioButton.UseVisualStyleBackColor = True
         '
         'ContinueButton
         '
@@ -152,7 +152,7 @@ Partial Class NumberDecksForm
     End Sub
     Friend WithEvents OneDeckRadioButton As System.Windows.Forms.RadioButton
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
-    Friend WithEvents TwoDecksRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents FourDecksRadioButton As System.Windows.Forms.RadioButton
     Friend WithEvents ContinueButton As System.Windows.Forms.Button
     Friend WithEvents EndGameButton As System.Windows.Forms.Button
     Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox

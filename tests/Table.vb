@@ -15,7 +15,7 @@ Friend Module Table
             .CardTestForm = Nothing
             .NumberDecksForm = Nothing
             .NumberDecksForm.Show()
-            .NumberDecksForm.TwoDecksRadioButton.Checked = fourDecks
+            .NumberDecksForm.FourDecksRadioButton.Checked = fourDecks
             .NumberDecksForm.OneThousandRadioButton.Checked = oneThousand
             .NumberDecksForm.ContinueButton.PerformClick()
             Return .CardTestForm
