@@ -79,12 +79,11 @@ Public Class CardTestForm
         Else : NumberOfPlayersInteger = 4
         End If
 
-        Dim myFormArray(NumberOfPlayersInteger) As Form
         Dim pt As Point
 
         pt.X = 626
         For i = 1 To NumberOfPlayersInteger
-            myFormArray(i) = New Form2()
+            PlayersForm(i) = New Form2()
         Next
 
         For i = 1 To NumberOfPlayersInteger
@@ -92,13 +91,12 @@ Public Class CardTestForm
             ' pt.Y starts at 0, so player i is placed at y = 167 * i. For example, player 4 is at
             ' (626, 668).
             pt.Y = (pt.Y + 167)
-            myFormArray(i).Location = pt
-            myFormArray(i).Tag = i
-            myFormArray(i).Text = "Player " + i.ToString
-            myFormArray(i).Enabled = False
-            PlayersForm(i) = myFormArray(i)
+            PlayersForm(i).Location = pt
+            PlayersForm(i).Tag = i
+            PlayersForm(i).Text = "Player " + i.ToString
+            PlayersForm(i).Enabled = False
             PlayersForm(i).TotalCreditsLabel.Text = Credits(i)
-            myFormArray(i).Show()
+            PlayersForm(i).Show()
         Next
         Enable()
 
