@@ -106,8 +106,7 @@ Public Class CardTestForm
     Public Function GetCardImage(ByVal card As Card) As Image
         If card IsNot Nothing Then
             ' The resource name is the card text with its spaces removed.
-            Dim obj As Object = My.Resources.ResourceManager.GetObject(card.ToString.Replace(" ", ""))
-            GetCardImage = obj
+            GetCardImage = My.Resources.ResourceManager.GetObject(card.ToString.Replace(" ", ""))
         Else
 
             DealButton.Enabled = False
