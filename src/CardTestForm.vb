@@ -126,7 +126,7 @@ Public Class CardTestForm
         crd = Deck.DealCard()
         ' When the deck has run out, it is shuffled again and the hand goes on.
         If crd Is Nothing Then Deck.Shuffle() : crd = Deck.DealCard()
-        CardImage((HitNumberInteger)).Image = GetCardImage(crd) ' present  card in pict box
+        CardImage(HitNumberInteger).Image = GetCardImage(crd) ' present  card in pict box
         HitNumberInteger = (HitNumberInteger + 1)
 
         ' find card value and add to hand total
